@@ -22,6 +22,8 @@ Partial Class Form1
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.B_Importer = New System.Windows.Forms.Button
+        Me.B_Capture = New System.Windows.Forms.Button
         Me.B_Transparence = New System.Windows.Forms.Button
         Me.B_Vitesse = New System.Windows.Forms.Button
         Me.B_Sauvegarder = New System.Windows.Forms.Button
@@ -29,6 +31,24 @@ Partial Class Form1
         Me.OFD_ChoixPhoto = New System.Windows.Forms.OpenFileDialog
         CType(Me.PB_Photo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'B_Importer
+        '
+        Me.B_Importer.Location = New System.Drawing.Point(12, 12)
+        Me.B_Importer.Name = "B_Importer"
+        Me.B_Importer.Size = New System.Drawing.Size(120, 23)
+        Me.B_Importer.TabIndex = 0
+        Me.B_Importer.Text = "Importer une photo"
+        Me.B_Importer.UseVisualStyleBackColor = True
+        '
+        'B_Capture
+        '
+        Me.B_Capture.Location = New System.Drawing.Point(138, 12)
+        Me.B_Capture.Name = "B_Capture"
+        Me.B_Capture.Size = New System.Drawing.Size(120, 23)
+        Me.B_Capture.TabIndex = 1
+        Me.B_Capture.Text = "Capturer l'écran"
+        Me.B_Capture.UseVisualStyleBackColor = True
         '
         'B_Transparence
         '
@@ -83,12 +103,16 @@ Partial Class Form1
         Me.Controls.Add(Me.B_Sauvegarder)
         Me.Controls.Add(Me.B_Vitesse)
         Me.Controls.Add(Me.B_Transparence)
+        Me.Controls.Add(Me.B_Capture)
+        Me.Controls.Add(Me.B_Importer)
         Me.Name = "Form1"
         Me.Text = "Instant Photo"
         CType(Me.PB_Photo, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents B_Importer As System.Windows.Forms.Button
+    Friend WithEvents B_Capture As System.Windows.Forms.Button
     Friend WithEvents B_Transparence As System.Windows.Forms.Button
     Friend WithEvents B_Vitesse As System.Windows.Forms.Button
     Friend WithEvents B_Sauvegarder As System.Windows.Forms.Button

@@ -15,4 +15,27 @@ Public Class Form1Tests
         Assert.True(Affichee)
     End Sub
 
+    <Fact>
+    Public Sub UneImageImporteeDonneSaTailleEtLeType1()
+        Dim F As Instant_Photo.Form1 = NouveauForm1()
+        Importer(F, 30, 20, ".png")
+        Assert.Equal({30, 20, 1}, {F.ImageWidth, F.ImageHeight, F.TypeImage})
+        Assert.Same(F.PhotoSource, F.PB_Photo.Image)
+        Assert.True(F.B_Sauvegarder.Enabled)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UneCaptureSansImportOuvreSauvegardeALaTailleDeLEcran()
+        Dim F As Instant_Photo.Form1 = NouveauForm1()
+        F.B_Capture.PerformClick()
+        Assert.Equal({Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height, 0}, {F.ImageWidth, F.ImageHeight, F.TypeImage})
+        AvecDialogue(Of Instant_Photo.Sauvegarde)(AddressOf F.B_Sauvegarder.PerformClick,
+                                                  Sub(S)
+                                                      Assert.Equal(F.ImageWidth, CInt(S.NUD_Width.Value))
+                                                      S.Close()
+                                                  End Sub)
+        F.Close()
+    End Sub
+
 End Class
