@@ -38,4 +38,34 @@ Public Class Form1Tests
         F.Close()
     End Sub
 
+    <Fact>
+    Public Sub LaBarreVitesseReduitLImageSansChangerSaTaille()
+        Dim F As Instant_Photo.Form1 = NouveauForm1()
+        Importer(F, 40, 20, ".png")
+        AvecDialogue(Of Instant_Photo.Vitesse)(AddressOf F.B_Vitesse.PerformClick,
+                                               Sub(V)
+                                                   V.TBar_Transparence.Value = 50
+                                                   Declencher(V.TBar_Transparence, "Scroll", EventArgs.Empty)
+                                                   V.Close()
+                                               End Sub)
+        Assert.Equal({20, 10, 40}, {F.PhotoSource.Width, F.PhotoSource.Height, F.ImageWidth})
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LaBarreTransparenceDonneLAlphaDesPixels()
+        Dim F As Instant_Photo.Form1 = NouveauForm1()
+        Importer(F, 4, 4, ".png")
+        For Each Cas As Integer() In {New Integer() {10, 235}, New Integer() {128, 0}}
+            AvecDialogue(Of Instant_Photo.Transparence)(AddressOf F.B_Transparence.PerformClick,
+                                                        Sub(T)
+                                                            T.TBar_Transparence.Value = Cas(0)
+                                                            Declencher(T.TBar_Transparence, "Scroll", EventArgs.Empty)
+                                                            T.Close()
+                                                        End Sub)
+            Assert.Equal(Cas(1), F.PhotoSource.GetPixel(3, 3).A)
+        Next
+        F.Close()
+    End Sub
+
 End Class

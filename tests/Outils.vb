@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ' Deux tests WinForms en même temps font planter l'hôte de test sous Mono.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -33,6 +35,11 @@ Friend Module Outils
         Minuteur.Dispose()
         If Erreur IsNot Nothing Then Throw New Exception(Erreur.Message, Erreur)
         Assert.True(Fait, GetType(T).Name & " ne s'est pas ouverte")
+    End Sub
+
+    ' Ce que fait l'utilisateur sur une barre: l'événement (Scroll) du contrôle.
+    Sub Declencher(ByVal Controle As Control, ByVal Evenement As String, ByVal Arguments As EventArgs)
+        Controle.GetType().GetMethod("On" & Evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Controle, {Arguments})
     End Sub
 
     ' Importe par le bouton et la vraie boîte de dialogue une image W x H créée pour le test.
