@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Public NbCapture As Integer ' Nombre d'images sauvegardées, pour un nom différent à chaque image
+    Public Shared NbCapture As Integer ' Nombre d'images sauvegardées, pour un nom différent à chaque image. Shared: Sauvegarde l'incrémente depuis son BackgroundWorker, un autre Thread, où Form1 serait une autre instance
     Public ReductionQualite As Double = 1 ' De 0.05 à 1, choisi dans Vitesse: l'image est réduite de ce facteur avant son traitement
     Public NiveauTransparence As Integer = 0 ' De 0 (opaque) à 255 (transparent), choisi dans Transparence
     Public PhotoSource As Bitmap ' L'image traitée, celle qui est affichée et sauvegardée
@@ -53,6 +53,7 @@ Public Class Form1
 
     Private Sub B_Sauvegarder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Sauvegarder.Click
         Sauvegarde.ShowDialog()
+        Sauvegarde.Dispose() ' Une nouvelle fenêtre à chaque fois, dont le Load relit l'image de Form1
     End Sub
 
 End Class

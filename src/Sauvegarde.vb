@@ -31,7 +31,7 @@ Public Class Sauvegarde
             CaptureName = "Capture N°" & Form1.NbCapture & ".png" ' On concatène "Capture N°" avec le nombre de la capture et le png, on obtient donc par exemple pour la première capture: Capture N°1.png
         End If
         Try
-            Dim Bureau As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\"
+            Dim Bureau As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & IO.Path.DirectorySeparatorChar
             ' Any failure here, including a width or height of 0, ends up in the Catch below.
             Dim FirstImage As Bitmap = New Bitmap(Image, Convert.ToInt32(NUD_Width.Value), Convert.ToInt32(NUD_Height.Value)) ' On crée un photo qui comporte les dimensions Width et Height dans les deux NumericUpDown
             FirstImage.Save(Bureau & CaptureName) ' On enregistre la première image dans le répértoire où l'on veut ainsi que le nom

@@ -37,6 +37,23 @@ Friend Module Outils
         Assert.True(Fait, GetType(T).Name & " ne s'est pas ouverte")
     End Sub
 
+    ' Laisse tourner la boucle des messages jusqu'à ce que Condition soit vraie (au plus 10 secondes).
+    Function Attendre(ByVal Condition As Func(Of Boolean)) As Boolean
+        Dim Fin As Date = Now.AddSeconds(10)
+        While Not Condition() AndAlso Now < Fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return Condition()
+    End Function
+
+    ' Attend le MsgBox (une fenêtre de System.Windows.Forms même) et le ferme comme l'utilisateur.
+    Sub FermerMessage()
+        Dim Message As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.GetType().Assembly Is GetType(Form).Assembly)
+        Assert.True(Attendre(Function() Message() IsNot Nothing), "Aucun message")
+        Message().Close()
+    End Sub
+
     ' Ce que fait l'utilisateur sur une barre: l'événement (Scroll) du contrôle.
     Sub Declencher(ByVal Controle As Control, ByVal Evenement As String, ByVal Arguments As EventArgs)
         Controle.GetType().GetMethod("On" & Evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Controle, {Arguments})
