@@ -65,11 +65,11 @@ Public Class Sauvegarde
         Timer_Ratio.Enabled = True ' On active le timer qui gère le ratio
     End Sub
 
-    Private Sub NUD_Width_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUD_Width.Click ' Correspond au changement de largeur
+    Private Sub NUD_Width_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUD_Width.Click, NUD_Width.MouseDown ' Correspond au changement de largeur
         ChangeWidthOrHeigth = _Width
     End Sub
 
-    Private Sub NUD_Height_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUD_Height.Click ' Idem pour hauteur
+    Private Sub NUD_Height_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NUD_Height.Click, NUD_Height.MouseDown ' Idem pour hauteur
         ChangeWidthOrHeigth = _Heigth
     End Sub
 

@@ -54,7 +54,7 @@ Friend Module Outils
         Message().Close()
     End Sub
 
-    ' Ce que fait l'utilisateur sur une barre: l'événement (Scroll) du contrôle.
+    ' Ce que fait l'utilisateur sur une barre ou une case: l'événement (Scroll, MouseDown) du contrôle.
     Sub Declencher(ByVal Controle As Control, ByVal Evenement As String, ByVal Arguments As EventArgs)
         Controle.GetType().GetMethod("On" & Evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Controle, {Arguments})
     End Sub

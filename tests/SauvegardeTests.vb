@@ -69,4 +69,18 @@ Public Class SauvegardeTests
         F.Close()
     End Sub
 
+    <Fact>
+    Public Sub AvecLesProportionsUneNouvelleLargeurDonneLaHauteurDuRatio()
+        Dim F As Instant_Photo.Form1 = NouveauForm1()
+        Importer(F, 300, 200, ".png")
+        AvecDialogue(Of Instant_Photo.Sauvegarde)(AddressOf F.B_Sauvegarder.PerformClick,
+                                                  Sub(S)
+                                                      Declencher(S.NUD_Width, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)) ' Sous Mono, un clic dans la case ne donne que MouseDown
+                                                      S.NUD_Width.Value = 100
+                                                      Assert.True(Attendre(Function() S.NUD_Height.Value = 67), "Hauteur: " & S.NUD_Height.Value)
+                                                      S.Close()
+                                                  End Sub)
+        F.Close()
+    End Sub
+
 End Class
