@@ -47,10 +47,13 @@ Friend Module Outils
         Return Condition()
     End Function
 
-    ' Attend le MsgBox (une fenêtre de System.Windows.Forms même) et le ferme comme l'utilisateur.
+    ' Attend le MsgBox (une fenêtre de System.Windows.Forms même), le laisse affiché un moment et le ferme comme l'utilisateur.
+    ' Sous Mono, un MsgBox du BackgroundWorker fermé aussitôt affiché fait parfois attendre sans fin la fermeture de Sauvegarde.
     Sub FermerMessage()
         Dim Message As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.GetType().Assembly Is GetType(Form).Assembly)
         Assert.True(Attendre(Function() Message() IsNot Nothing), "Aucun message")
+        Dim Lu As Date = Now.AddMilliseconds(300)
+        Attendre(Function() Now > Lu)
         Message().Close()
     End Sub
 
