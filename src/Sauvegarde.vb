@@ -17,8 +17,8 @@ Public Class Sauvegarde
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         PB_Etat.Style = ProgressBarStyle.Marquee
         PB_Etat.Refresh()
-        ' A second click while the worker is still saving makes RunWorkerAsync throw.
-        BW_Sauvegarde.RunWorkerAsync()
+        ' A second click while the worker is still saving starts nothing.
+        If Not BW_Sauvegarde.IsBusy Then BW_Sauvegarde.RunWorkerAsync()
     End Sub
 
     Private Sub BW_Sauvegarde_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BW_Sauvegarde.DoWork ' L'enregistrement de l'image se fait dans un BackGroundWorker afin de éviter que le programme ne reste figé à cause du traitement qui est long et donc ne plante pas le programme
@@ -33,12 +33,18 @@ Public Class Sauvegarde
         Try
             Dim Bureau As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & IO.Path.DirectorySeparatorChar
             ' Any failure here, including a width or height of 0, ends up in the Catch below.
-            Dim FirstImage As Bitmap = New Bitmap(Image, Convert.ToInt32(NUD_Width.Value), Convert.ToInt32(NUD_Height.Value)) ' On crée un photo qui comporte les dimensions Width et Height dans les deux NumericUpDown
-            FirstImage.Save(Bureau & CaptureName) ' On enregistre la première image dans le répértoire où l'on veut ainsi que le nom
-            MsgBox("Votre image à été sauvegardée sur votre bureau:" & vbLf & Bureau & CaptureName, MsgBoxStyle.Information, "") ' et on informe l'utilisateur que l'enregistrement s'est correctement éffectué.
-            Me.Close()
-        Catch ex As Exception ' si il y a eu une erreur, c'est que l'image est trop grande
-            MsgBox("Impossible d'enregistrer: Votre image semble trop grande.", MsgBoxStyle.Critical, "")
+            Using FirstImage As Bitmap = New Bitmap(Image, Convert.ToInt32(NUD_Width.Value), Convert.ToInt32(NUD_Height.Value)) ' On crée un photo qui comporte les dimensions Width et Height dans les deux NumericUpDown
+                FirstImage.Save(Bureau & CaptureName, Imaging.ImageCodecInfo.GetImageEncoders().First(Function(Codec) Codec.FilenameExtension.Contains(CaptureName.Substring(CaptureName.Length - 4).ToUpper())), Nothing) ' On enregistre la première image dans le répértoire où l'on veut ainsi que le nom, au format de ses quatre derniers caractères (.png, .jpg, jpeg...)
+            End Using
+            Me.Invoke(Sub()
+                          MsgBox("Votre image à été sauvegardée sur votre bureau:" & vbLf & Bureau & CaptureName, MsgBoxStyle.Information, "") ' et on informe l'utilisateur que l'enregistrement s'est correctement éffectué.
+                          Me.Close()
+                      End Sub) ' Le message et la fermeture se font dans le Thread principal
+        Catch ex As Exception ' si il y a eu une erreur, on arrête la barre et on dit laquelle
+            Me.Invoke(Sub()
+                          PB_Etat.Style = ProgressBarStyle.Blocks
+                          MsgBox("Impossible d'enregistrer: " & ex.Message, MsgBoxStyle.Critical, "")
+                      End Sub)
         End Try
     End Sub
 
@@ -46,8 +52,8 @@ Public Class Sauvegarde
         NUD_Width.Validate()
         PB_Etat.Style = ProgressBarStyle.Blocks
         PB_Etat.Refresh()
-        ' DoWork reads the two NumericUpDown values and calls Me.Close from the worker thread,
-        ' which relies on this setting.
+        ' DoWork reads the two NumericUpDown values from the worker thread, which relies on this
+        ' setting.
         Control.CheckForIllegalCrossThreadCalls = False
         Control.CheckForIllegalCrossThreadCalls = False 'Ces deux lignes servent à dire que l'on autorise à manipuler un objet du Thread principale à partir d'un sous Thread, On Initialize alors l'image "Image" avec l'image de Form1 (soit l'image originale) et les autres variables avec celles de Form1.
         Image = New Bitmap(Form1.PhotoSource)

@@ -47,15 +47,23 @@ Friend Module Outils
         Return Condition()
     End Function
 
-    ' Attend le MsgBox (une fenêtre de System.Windows.Forms même), le laisse affiché un moment et le ferme comme l'utilisateur.
-    ' Sous Mono, un MsgBox du BackgroundWorker fermé aussitôt affiché fait parfois attendre sans fin la fermeture de Sauvegarde.
-    Sub FermerMessage()
-        Dim Message As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.GetType().Assembly Is GetType(Form).Assembly)
-        Assert.True(Attendre(Function() Message() IsNot Nothing), "Aucun message")
-        Dim Lu As Date = Now.AddMilliseconds(300)
-        Attendre(Function() Now > Lu)
-        Message().Close()
-    End Sub
+    ' Ferme comme l'utilisateur, un moment après son affichage, le MsgBox (une fenêtre de System.Windows.Forms même) de la
+    ' sauvegarde que S a lancée, et attend la fin de celle-ci. Rend vrai si le message était celui du Thread principal.
+    Function FermerMessage(ByVal S As Instant_Photo.Sauvegarde) As Boolean
+        Dim Principal As Boolean
+        Dim Minuteur As New Timer With {.Interval = 300}
+        AddHandler Minuteur.Tick, Sub()
+                                      Dim Message As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.GetType().Assembly Is GetType(Form).Assembly)
+                                      If Message Is Nothing Then Return
+                                      Minuteur.Stop()
+                                      Principal = Not Message.InvokeRequired
+                                      Message.Close()
+                                  End Sub
+        Minuteur.Start()
+        Attendre(Function() Not S.BW_Sauvegarde.IsBusy)
+        Minuteur.Dispose()
+        Return Principal
+    End Function
 
     ' Ce que fait l'utilisateur sur une barre ou une case: l'événement (Scroll, MouseDown) du contrôle.
     Sub Declencher(ByVal Controle As Control, ByVal Evenement As String, ByVal Arguments As EventArgs)

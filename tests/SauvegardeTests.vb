@@ -6,7 +6,7 @@ Public Class SauvegardeTests
         IO.Directory.CreateDirectory(Bureau)
     End Sub
 
-    ' Ouvre Sauvegarde depuis Form1, y met la taille W x H sans garder les proportions et clique sur Sauvegarder.
+    ' Ouvre Sauvegarde depuis Form1, y met la taille W x H sans garder les proportions et clique deux fois sur Sauvegarder.
     ' Rend vrai si la fenêtre s'est fermée d'elle-même après le message, comme après une sauvegarde réussie.
     Function Sauvegarder(ByVal F As Instant_Photo.Form1, ByVal W As Integer, ByVal H As Integer) As Boolean
         Dim Fermee As Boolean
@@ -16,8 +16,8 @@ Public Class SauvegardeTests
                                                       S.NUD_Width.Value = W
                                                       S.NUD_Height.Value = H
                                                       S.Button1.PerformClick()
-                                                      FermerMessage()
-                                                      Attendre(Function() Not S.BW_Sauvegarde.IsBusy)
+                                                      S.Button1.PerformClick() ' Pendant la sauvegarde: ne lance rien
+                                                      Assert.True(FermerMessage(S), "Aucun message du Thread principal")
                                                       Fermee = Not S.Visible
                                                       If Not Fermee Then S.Close()
                                                   End Sub)
@@ -72,12 +72,12 @@ Public Class SauvegardeTests
     <Fact>
     Public Sub AvecLesProportionsUneNouvelleLargeurDonneLaHauteurDuRatio()
         Dim F As Instant_Photo.Form1 = NouveauForm1()
-        Importer(F, 300, 200, ".png")
+        Importer(F, 200, 300, ".png")
         AvecDialogue(Of Instant_Photo.Sauvegarde)(AddressOf F.B_Sauvegarder.PerformClick,
                                                   Sub(S)
                                                       Declencher(S.NUD_Width, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)) ' Sous Mono, un clic dans la case ne donne que MouseDown
-                                                      S.NUD_Width.Value = 100
-                                                      Assert.True(Attendre(Function() S.NUD_Height.Value = 67), "Hauteur: " & S.NUD_Height.Value)
+                                                      S.NUD_Width.Value = 101
+                                                      Assert.True(Attendre(Function() S.NUD_Height.Value = 152), "Hauteur: " & S.NUD_Height.Value)
                                                       S.Close()
                                                   End Sub)
         F.Close()
