@@ -86,9 +86,9 @@ Public Class Sauvegarde
             If ChangeWidthOrHeigth = _Width Then
                 ' Ceiling rounds up. For a 1920x1080 source, Ratio is about 1.778, so a width of
                 ' 1000 gives a height of 563.
-                NUD_Height.Value = Math.Ceiling(NUD_Width.Value / Ratio) ' Si il a changé la largeur, on calcul la nouvelle hauteur en fonction de la nouvelle largeur
+                NUD_Height.Value = Math.Min(Math.Ceiling(NUD_Width.Value / Ratio), NUD_Height.Maximum) ' Si il a changé la largeur, on calcul la nouvelle hauteur en fonction de la nouvelle largeur
             Else
-                NUD_Width.Value = Math.Ceiling(NUD_Height.Value * Ratio) ' Idem dans l'autre sens
+                NUD_Width.Value = Math.Min(Math.Ceiling(NUD_Height.Value * Ratio), NUD_Width.Maximum) ' Idem dans l'autre sens
             End If
         End If
     End Sub

@@ -78,6 +78,8 @@ Public Class SauvegardeTests
                                                       Declencher(S.NUD_Width, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)) ' Sous Mono, un clic dans la case ne donne que MouseDown
                                                       S.NUD_Width.Value = 101
                                                       Assert.True(Attendre(Function() S.NUD_Height.Value = 152), "Hauteur: " & S.NUD_Height.Value)
+                                                      S.NUD_Width.Value = 9000 ' La hauteur du ratio, 13500, dépasse le maximum
+                                                      Assert.True(Attendre(Function() S.NUD_Height.Value = S.NUD_Height.Maximum), "Hauteur: " & S.NUD_Height.Value)
                                                       S.Close()
                                                   End Sub)
         F.Close()
