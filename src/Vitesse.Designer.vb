@@ -25,12 +25,12 @@ Partial Class Vitesse
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Vitesse))
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
-        Me.PB_Transparence = New System.Windows.Forms.ProgressBar
-        Me.TBar_Transparence = New System.Windows.Forms.TrackBar
+        Me.PB_Vitesse = New System.Windows.Forms.ProgressBar
+        Me.TBar_Vitesse = New System.Windows.Forms.TrackBar
         Me.L_PhotoImporte = New System.Windows.Forms.Label
         Me.L_Pourcent = New System.Windows.Forms.Label
         Me.Panel5 = New System.Windows.Forms.Panel
-        CType(Me.TBar_Transparence, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TBar_Vitesse, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Label2
@@ -53,27 +53,27 @@ Partial Class Vitesse
         Me.Label1.TabIndex = 42
         Me.Label1.Text = "Vitesse de traitement"
         '
-        'PB_Transparence
+        'PB_Vitesse
         '
-        Me.PB_Transparence.Location = New System.Drawing.Point(32, 75)
-        Me.PB_Transparence.Minimum = 5
-        Me.PB_Transparence.Name = "PB_Transparence"
-        Me.PB_Transparence.Size = New System.Drawing.Size(502, 14)
-        Me.PB_Transparence.TabIndex = 38
-        Me.PB_Transparence.Value = 100
+        Me.PB_Vitesse.Location = New System.Drawing.Point(32, 75)
+        Me.PB_Vitesse.Minimum = 5
+        Me.PB_Vitesse.Name = "PB_Vitesse"
+        Me.PB_Vitesse.Size = New System.Drawing.Size(502, 14)
+        Me.PB_Vitesse.TabIndex = 38
+        Me.PB_Vitesse.Value = 100
         '
-        'TBar_Transparence
+        'TBar_Vitesse
         '
-        Me.TBar_Transparence.AutoSize = False
-        Me.TBar_Transparence.BackColor = System.Drawing.Color.White
-        Me.TBar_Transparence.Location = New System.Drawing.Point(24, 43)
-        Me.TBar_Transparence.Maximum = 100
-        Me.TBar_Transparence.Minimum = 5
-        Me.TBar_Transparence.Name = "TBar_Transparence"
-        Me.TBar_Transparence.Size = New System.Drawing.Size(518, 26)
-        Me.TBar_Transparence.TabIndex = 39
-        Me.TBar_Transparence.TabStop = False
-        Me.TBar_Transparence.Value = 100
+        Me.TBar_Vitesse.AutoSize = False
+        Me.TBar_Vitesse.BackColor = System.Drawing.Color.White
+        Me.TBar_Vitesse.Location = New System.Drawing.Point(24, 43)
+        Me.TBar_Vitesse.Maximum = 100
+        Me.TBar_Vitesse.Minimum = 5
+        Me.TBar_Vitesse.Name = "TBar_Vitesse"
+        Me.TBar_Vitesse.Size = New System.Drawing.Size(518, 26)
+        Me.TBar_Vitesse.TabIndex = 39
+        Me.TBar_Vitesse.TabStop = False
+        Me.TBar_Vitesse.Value = 100
         '
         'L_PhotoImporte
         '
@@ -112,8 +112,8 @@ Partial Class Vitesse
         Me.ClientSize = New System.Drawing.Size(572, 126)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.PB_Transparence)
-        Me.Controls.Add(Me.TBar_Transparence)
+        Me.Controls.Add(Me.PB_Vitesse)
+        Me.Controls.Add(Me.TBar_Vitesse)
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.L_PhotoImporte)
         Me.Controls.Add(Me.L_Pourcent)
@@ -123,15 +123,15 @@ Partial Class Vitesse
         Me.Name = "Vitesse"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Vitesse de traitement des images"
-        CType(Me.TBar_Transparence, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TBar_Vitesse, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents PB_Transparence As System.Windows.Forms.ProgressBar
-    Friend WithEvents TBar_Transparence As System.Windows.Forms.TrackBar
+    Friend WithEvents PB_Vitesse As System.Windows.Forms.ProgressBar
+    Friend WithEvents TBar_Vitesse As System.Windows.Forms.TrackBar
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents L_PhotoImporte As System.Windows.Forms.Label
     Friend WithEvents L_Pourcent As System.Windows.Forms.Label

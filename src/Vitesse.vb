@@ -1,12 +1,12 @@
 Public Class Vitesse
 
-    Private Sub TBar_Transparence_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBar_Transparence.Scroll
+    Private Sub TBar_Vitesse_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBar_Vitesse.Scroll
 
         ' VB division is floating point here, so 5..100 becomes 0.05..1.0, e.g. 50 gives 0.5.
-        Form1.ReductionQualite = TBar_Transparence.Value / 100
+        Form1.ReductionQualite = TBar_Vitesse.Value / 100
 
-        PB_Transparence.Value = TBar_Transparence.Value
-        L_Pourcent.Text = TBar_Transparence.Value & "%"
+        PB_Vitesse.Value = TBar_Vitesse.Value
+        L_Pourcent.Text = TBar_Vitesse.Value & "%"
 
     End Sub
  

@@ -44,8 +44,8 @@ Public Class Form1Tests
         Importer(F, 40, 20, ".png")
         AvecDialogue(Of Instant_Photo.Vitesse)(AddressOf F.B_Vitesse.PerformClick,
                                                Sub(V)
-                                                   V.TBar_Transparence.Value = 50
-                                                   Declencher(V.TBar_Transparence, "Scroll", EventArgs.Empty)
+                                                   V.TBar_Vitesse.Value = 50
+                                                   Declencher(V.TBar_Vitesse, "Scroll", EventArgs.Empty)
                                                    V.Close()
                                                End Sub)
         Assert.Equal({20, 10, 40}, {F.PhotoSource.Width, F.PhotoSource.Height, F.ImageWidth})
