@@ -4,7 +4,7 @@ Public Class Sauvegarde
     Dim ImHeight As Integer
     Dim ImWidth As Integer
     Dim TypeImage As Integer
-    Dim PathForm1 As String
+    Dim ExtensionImage As String
     Dim ChangeWidthOrHeigth As Boolean ' Sert à choisir si c'est le Width qui est modifier par l'utilisateur (True) ou Height (False) pour le cas ou le ratio est vérouillé.
     ''' <summary>
     ''' Boolean constants: 1 converts to True and 0 to False.
@@ -26,7 +26,7 @@ Public Class Sauvegarde
         Form1.NbCapture += 1 ' On s'assure que chaque image est sauvegardé avec un nom différent
         Dim CaptureName As String
         If TypeImage = 1 Then ' Si c'est une Image importée
-            CaptureName = "Image N°" & Form1.NbCapture & PathForm1 ' On concatène "Image N°" avec le numero de la photo et l'extension de la photo choisie => Exemple: Image N°2.jpg
+            CaptureName = "Image N°" & Form1.NbCapture & ExtensionImage ' On concatène "Image N°" avec le numero de la photo et l'extension de la photo choisie => Exemple: Image N°2.jpg
         Else
             CaptureName = "Capture N°" & Form1.NbCapture & ".png" ' On concatène "Capture N°" avec le nombre de la capture et le png, on obtient donc par exemple pour la première capture: Capture N°1.png
         End If
@@ -62,7 +62,7 @@ Public Class Sauvegarde
         TypeImage = Form1.TypeImage
         ' Keeps only the last four characters of the chosen file name, so "photo.jpg" gives
         ' ".jpg". A name shorter than four characters makes Remove throw.
-        PathForm1 = Form1.OFD_ChoixPhoto.FileName.Remove(0, Form1.OFD_ChoixPhoto.FileName.Length - 4)
+        ExtensionImage = Form1.OFD_ChoixPhoto.FileName.Remove(0, Form1.OFD_ChoixPhoto.FileName.Length - 4)
         ' The timer is still off here, so these two writes do not trigger a ratio adjustment.
         NUD_Height.Value = ImHeight
         NUD_Width.Value = ImWidth
