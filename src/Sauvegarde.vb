@@ -6,11 +6,8 @@ Public Class Sauvegarde
     Dim TypeImage As Integer
     Dim ExtensionImage As String
     Dim ChangeWidthOrHeigth As Boolean ' Sert à choisir si c'est le Width qui est modifier par l'utilisateur (True) ou Height (False) pour le cas ou le ratio est vérouillé.
-    ''' <summary>
-    ''' Boolean constants: 1 converts to True and 0 to False.
-    ''' </summary>
-    Const _Width As Boolean = 1
-    Const _Heigth As Boolean = 0
+    Const _Width As Boolean = True
+    Const _Heigth As Boolean = False
 
     Dim Ratio As Double
 
