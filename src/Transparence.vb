@@ -5,7 +5,7 @@ Public Class Transparence
 
         ' Doubling maps 0..127 to 0..254; the top step 128 is pinned at 255 because doubling would
         ' give 256.
-        If TBar_Transparence.Value = 128 Then
+        If TBar_Transparence.Value = TBar_Transparence.Maximum Then
             Form1.NiveauTransparence = 255
         Else
             Form1.NiveauTransparence = TBar_Transparence.Value * 2
